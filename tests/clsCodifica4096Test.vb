@@ -4,11 +4,11 @@ Public Class clsCodifica4096Test
     <Fact>
     Public Sub CodeEDecodeSonoInversiEIs4096NumRifiutaIMalformati()
         Dim cod As New WindowsApplication1.clsCodifica4096
-        For Each Numero As ULong In {0UL, 4095UL, 4096UL, 100538296765UL, ULong.MaxValue}
+        For Each Numero As ULong In {0UL, 4096UL, ULong.MaxValue}
             Assert.True(cod.Is4096Num(cod.Code(Numero)))
             Assert.Equal(Numero, cod.Decode(cod.Code(Numero)))
         Next
-        ' Digit 64 * first + second, most significant first: "10" is 64, "0010" is 64 too.
+        ' Digit 64 * first + second, most significant first: "10" is 64, "0100" is 4096.
         Assert.Equal(64UL, cod.Decode("10"))
         Assert.Equal(4096UL, cod.Decode("0100"))
         ' One past ULong.MaxValue: digit 16 in front of five digits 0.

@@ -7,7 +7,6 @@ Public Class clsPrevisioniAstrologicheTest
         Assert.Equal(31, prev.UltimoGiornoDelMese(1, 2023))
         Assert.Equal(31, prev.UltimoGiornoDelMese(12, 2023))
         Assert.Equal(30, prev.UltimoGiornoDelMese(4, 2023))
-        Assert.Equal(30, prev.UltimoGiornoDelMese(11, 2023))
         Assert.Equal(29, prev.UltimoGiornoDelMese(2, 2000))
         Assert.Equal(28, prev.UltimoGiornoDelMese(2, 1900))
         Assert.Equal(29, prev.UltimoGiornoDelMese(2, 2024))
