@@ -7,7 +7,7 @@ Public Class frmInfluenzaAstrale
     Dim gbSpostamento As Integer
     Dim GraphicsFun As System.Drawing.Graphics
 
-    Private Sub Form1_Paint(ByVal sender As Object, _
+    Private Sub frmInfluenzaAstrale_Paint(ByVal sender As Object, _
 ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
 
     End Sub
@@ -53,7 +53,7 @@ ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Next Contatore1
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmInfluenzaAstrale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.lblPrevisioniDelMese.Text = ""
         Me.lblData.Text = ""
         ' ShowDialog blocks this Load until the access check dialog closes.
