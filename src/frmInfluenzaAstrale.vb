@@ -14,9 +14,6 @@ ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim GraphicDay As New TextBox
-        Dim dbData As Date
-        dbData = Nothing
         lblPrevisioniDelMese.Text = ""
         lblData.Text = ""
         gbSpostamento = 0
