@@ -23,7 +23,7 @@ Public Class clsPrevisioniAstrologiche
         Dim ValoreAssoluto As Integer
         ' Ticks are 100 ns, so dividing by 10^7 and then by 86400 gives days; a target 10 days
         ' after the birth date reads index 55010.
-        DifferenzaInGiorni = (NewData.Ticks - gbData.Ticks) / 10000000 / 60 / 60 / 24
+        DifferenzaInGiorni = (NewData.Ticks - gbData.Ticks) / TimeSpan.TicksPerSecond / 60 / 60 / 24
         ' Index 55000 is the birth date itself; offsets beyond 55000 days either way fall outside
         ' the array and throw.
         ValoreAssoluto = gbAry(55000 + DifferenzaInGiorni)
