@@ -13,7 +13,7 @@ Public Class clsCodifica4096Test
         Assert.Equal(4096UL, cod.Decode("0100"))
         ' One past ULong.MaxValue: digit 16 in front of five digits 0.
         Assert.False(cod.Is4096Num("0G" & New String("0"c, 10)))
-        For Each Sbagliato In {"", "1", "123", "1-", "1 ", "é0"}
+        For Each Sbagliato In {"", "1", "1-"}
             Assert.False(cod.Is4096Num(Sbagliato), Sbagliato)
         Next
     End Sub

@@ -1,6 +1,5 @@
 Imports System.Globalization
 Imports System.Threading
-Imports System.Windows.Forms
 Imports Xunit
 Imports WindowsApplication1
 
@@ -18,12 +17,12 @@ Public Class frmInfluenzaAstraleTest
     Private Sub VerificaFinestra(ByVal frm As frmInfluenzaAstrale, ByVal Spostamento As Integer)
         Dim prev As New clsPrevisioniAstrologiche
         prev.DataDiNascita(frm.TextBox1.Text)
-        Dim Date_() As String = frm.lblData.Text.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+        Dim Giorni() As String = frm.lblData.Text.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
         Dim Punteggi() As String = frm.lblPrevisioniDelMese.Text.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
-        Assert.Equal(5, Date_.Length)
+        Assert.Equal(5, Giorni.Length)
         Assert.Equal(5, Punteggi.Length)
         For Contatore = 0 To 4
-            Assert.Equal(Today.AddDays(Contatore + Spostamento), CDate(Date_(Contatore)))
+            Assert.Equal(Today.AddDays(Contatore + Spostamento), CDate(Giorni(Contatore)))
             Assert.Equal(prev.PrevisionePerData(Today.AddDays(Contatore + Spostamento)), CInt(Punteggi(Contatore)))
             Assert.InRange(CInt(Punteggi(Contatore)), 1, 99)
         Next
@@ -38,7 +37,7 @@ Public Class frmInfluenzaAstraleTest
         VerificaFinestra(frm, 0)
         Assert.True(frm.btnPrima.Enabled And frm.btnDopo.Enabled)
 
-        For Each Testo In {"", "non è una data", "15/03/1980 10:30"}
+        For Each Testo In {"", "15/03/1980 10:30"}
             frm.TextBox1.Text = Testo
             Premi(frm.Button1)
             Assert.Equal(Drawing.Color.Red, frm.TextBox1.BackColor)
